@@ -1,0 +1,75 @@
+Imports System.Reflection
+Imports Infragistics.Win.UltraWinSchedule
+
+''' <summary>
+''' The offering window's jobs, driven through its controls as a user drives them. The Gantt view's
+''' grid part has the visible columns AimRef, Description, Duration, StartDateTime and EndDateTime,
+''' 90 pixels each; its rows and header are 22 pixels high; a month on the chart part is 60 pixels.
+''' </summary>
+Public Class OfferingTests
+    Implements IDisposable
+
+    Private ReadOnly Form As New frmOffering
+    Private ReadOnly Messages As New List(Of String)
+    Private ReadOnly MessageCloser As New Timer With {.Interval = 100}
+
+    Public Sub New()
+        ' Any message box is read (Mono keeps its text in msgbox_text) and answered, so that a test
+        ' never waits on one.
+        AddHandler MessageCloser.Tick, Sub()
+                                           For Each open As Form In Application.OpenForms
+                                               If open IsNot Form AndAlso open.Modal Then
+                                                   Messages.Add(open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(open))
+                                                   open.Close()
+                                                   Exit For
+                                               End If
+                                           Next
+                                       End Sub
+        MessageCloser.Start()
+        Form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        MessageCloser.Dispose()
+        Form.Close()
+    End Sub
+
+    Private ReadOnly Property Tasks As TaskCollection
+        Get
+            Return Form.ugvOffering.CalendarInfo.Tasks
+        End Get
+    End Property
+
+    Private Sub PickOffering()
+        Form.ucmbOffering.DroppedDown = True
+        Form.ucmbOffering.SelectedIndex = 0
+        Form.ucmbOffering.DroppedDown = False
+    End Sub
+
+    Private Sub Mouse(action As String, x As Integer, y As Integer, Optional button As MouseButtons = MouseButtons.Left)
+        GetType(Control).GetMethod("OnMouse" & action, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Form.ugvOffering, {New MouseEventArgs(button, 1, x, y, 0)})
+    End Sub
+
+    Private Sub ClickRow(row As Integer)
+        Mouse("Down", 10, 22 * row + 33)
+        Mouse("Up", 10, 22 * row + 33)
+    End Sub
+
+    Private Sub FillQualification(aim As String, title As String, monthStart As Integer, duration As Integer)
+        Form.txtaim.Text = aim
+        Form.lblaimtitle.Text = title
+        Form.unumMonthStart.Value = monthStart
+        Form.unumDuration.Value = duration
+    End Sub
+
+    <Fact>
+    Public Sub StartOffersTheOfferingAndSetsUpTheGanttView()
+        Assert.Equal({"ABC"}, From item As Object In Form.ucmbOffering.Items Select Form.ucmbOffering.GetItemText(item))
+        Assert.Equal("", Form.ucmbOffering.Text)
+        Assert.Equal({"AimRef", "Description", "AimId"}, From column In Form.ugvOffering.CalendarInfo.CustomTaskColumns Select column.Key)
+        Assert.Equal(Infragistics.Win.DefaultableBoolean.False, Form.ugvOffering.GridSettings.ColumnSettings("AimId").Visible)
+        Assert.Equal(New Date(2013, 8, 1), Form.ugvOffering.TimelineSettings.PrimaryInterval.SynchronizingDate)
+        Assert.Equal(DateIntervalUnits.Months, Form.ugvOffering.TimelineSettings.PrimaryInterval.IntervalUnits)
+    End Sub
+End Class
