@@ -64,7 +64,7 @@ Public Class frmOffering
         End If
     End Sub
 
-    Private Sub ugvOffering_ActiveTaskChanged(sender As Object, e As Infragistics.Win.UltraWinGanttView.ActiveTaskChangedEventArgs)
+    Private Sub ugvOffering_ActiveTaskChanged(sender As Object, e As Infragistics.Win.UltraWinGanttView.ActiveTaskChangedEventArgs) Handles ugvOffering.ActiveTaskChanged
         UpdateTaskInfo()
     End Sub
     Private Sub ugvOffering_TaskElementDragComplete(sender As Object, e As Infragistics.Win.UltraWinGanttView.TaskElementDragCompleteEventArgs) Handles ugvOffering.TaskElementDragComplete
@@ -149,7 +149,7 @@ Public Class frmOffering
 
     End Function
 
-    Private Sub ugvOffering_ActiveTaskChanging(sender As Object, e As Infragistics.Win.UltraWinGanttView.ActiveTaskChangingEventArgs)
+    Private Sub ugvOffering_ActiveTaskChanging(sender As Object, e As Infragistics.Win.UltraWinGanttView.ActiveTaskChangingEventArgs) Handles ugvOffering.ActiveTaskChanging
         'This just tests if a task is dragged into a different project or action, this kind of assumes the developer tests this sort of thing themselves. 
         If Not IsNothing(e.NewActiveTask) And Not IsNothing(e.CurrentActiveTask) Then
             If e.CurrentActiveTask.ProjectKey <> e.NewActiveTask.ProjectKey Then

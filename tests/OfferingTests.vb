@@ -72,4 +72,55 @@ Public Class OfferingTests
         Assert.Equal(New Date(2013, 8, 1), Form.ugvOffering.TimelineSettings.PrimaryInterval.SynchronizingDate)
         Assert.Equal(DateIntervalUnits.Months, Form.ugvOffering.TimelineSettings.PrimaryInterval.IntervalUnits)
     End Sub
+
+    <Fact>
+    Public Sub PickingAnOfferingLoadsItsAimsOnceAndTypedTextLoadsNothing()
+        Form.ucmbOffering.Focus()
+        Form.ucmbOffering.Text = "XYZ"
+        Form.txtaim.Focus()
+        Assert.Empty(Tasks)
+
+        PickOffering()
+        PickOffering()
+        Assert.Equal({"12345689", "46456434", "65756745"}, From task In Tasks Select task.Name)
+        Assert.Equal({New Date(2013, 8, 1), New Date(2013, 9, 1), New Date(2013, 12, 1)}, From task In Tasks Select task.StartDateTime)
+        Assert.Equal({New Date(2014, 3, 1), New Date(2014, 1, 1), New Date(2014, 2, 1)}, From task In Tasks Select task.EndDateTime)
+        Assert.Equal("46456434", Tasks(1).GetCustomProperty("AimRef"))
+        Assert.Equal("Aim 2", Tasks(1).GetCustomProperty("Description"))
+        Assert.Equal(2, Tasks(1).GetCustomProperty("AimId"))
+    End Sub
+
+    <Fact>
+    Public Sub ClickingATaskShowsItsQualification()
+        PickOffering()
+        ClickRow(1)
+        Assert.Equal("46456434", Form.txtaim.Text)
+        Assert.Equal("Aim 2", Form.lblaimtitle.Text)
+        Assert.Equal(2D, Form.unumMonthStart.Value)
+        Assert.InRange(Form.unumDuration.Value, 3D, 5D)
+    End Sub
+
+    <Fact>
+    Public Sub DraggingATaskMovesItByWholeMonths()
+        PickOffering()
+        Mouse("Down", 600, 55)
+        Mouse("Move", 720, 55)
+        Mouse("Up", 720, 55)
+        Assert.Equal(New Date(2013, 11, 1), Tasks(1).StartDateTime)
+        Assert.Equal(TimeSpan.FromDays(122), Tasks(1).Duration)
+        Assert.Equal(4D, Form.unumMonthStart.Value)
+    End Sub
+
+    <Fact>
+    Public Sub ClickingIntoAnotherProjectSaysOops()
+        PickOffering()
+        ClickRow(1)
+        ClickRow(0)
+        Assert.Empty(Messages)
+
+        Form.btnAddQual.PerformClick()
+        ClickRow(1)
+        Assert.Equal({"oops"}, Messages)
+        Assert.Equal("46456434", Form.txtaim.Text)
+    End Sub
 End Class
