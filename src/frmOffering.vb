@@ -27,7 +27,9 @@ Public Class frmOffering
     End Sub
 
     Private Sub btnNew_Click(sender As System.Object, e As System.EventArgs) Handles btnNew.Click
-
+        ucmbOffering.Text = ""
+        ugvOffering.CalendarInfo.Tasks.Clear()
+        btnclear_Click(sender, e)
     End Sub
 
     Private Sub btnclear_Click(sender As System.Object, e As System.EventArgs) Handles btnclear.Click
@@ -38,8 +40,8 @@ Public Class frmOffering
         unumMonthStart.Value = 1
     End Sub
 
-    Private Sub btnSaveQual_Click(sender As System.Object, e As System.EventArgs) Handles btnAddQual.Click
-        Dim StartDateCalc As DateTime = CourseStartDate.AddMonths(CType(unumMonthStart.Value, Integer))
+    Private Sub btnSaveQual_Click(sender As System.Object, e As System.EventArgs) Handles btnAddQual.Click, InsertTaskToolStripMenuItem.Click
+        Dim StartDateCalc As DateTime = CourseStartDate.AddMonths(CType(unumMonthStart.Value, Integer) - 1)
         Dim EndDateCalc As DateTime = StartDateCalc.AddMonths(CType(unumDuration.Value, Integer))
 
         Dim PeriodDays As Integer = DateDiff(DateInterval.Day, StartDateCalc, EndDateCalc)
@@ -51,6 +53,23 @@ Public Class frmOffering
         ugvOffering.ActiveTask.SetCustomProperty("AimRef", txtaim.Text)
         ugvOffering.ActiveTask.SetCustomProperty("Description", lblaimtitle.Text)
         ugvOffering.ActiveTask.SetCustomProperty("AimId", -1)
+    End Sub
+
+    Private Sub DeleteTaskToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DeleteTaskToolStripMenuItem.Click
+        ugvOffering.CalendarInfo.Tasks.Remove(ugvOffering.ActiveTask)
+    End Sub
+
+    Private Sub EditTaskToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EditTaskToolStripMenuItem.Click
+        If Not IsNothing(ugvOffering.ActiveTask) Then
+            Dim StartDateCalc As DateTime = CourseStartDate.AddMonths(CType(unumMonthStart.Value, Integer) - 1)
+            Dim EndDateCalc As DateTime = StartDateCalc.AddMonths(CType(unumDuration.Value, Integer))
+
+            ugvOffering.ActiveTask.Name = txtaim.Text
+            ugvOffering.ActiveTask.StartDateTime = StartDateCalc
+            ugvOffering.ActiveTask.Duration = TimeSpan.FromDays(DateDiff(DateInterval.Day, StartDateCalc, EndDateCalc))
+            ugvOffering.ActiveTask.SetCustomProperty("AimRef", txtaim.Text)
+            ugvOffering.ActiveTask.SetCustomProperty("Description", lblaimtitle.Text)
+        End If
     End Sub
 
     ''' <summary>

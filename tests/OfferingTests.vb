@@ -123,4 +123,72 @@ Public Class OfferingTests
         Assert.Equal({"oops"}, Messages)
         Assert.Equal("46456434", Form.txtaim.Text)
     End Sub
+
+    <Fact>
+    Public Sub AddPutsTheTaskAtItsMonthStart()
+        PickOffering()
+        FillQualification("A100", "A new aim", 3, 2)
+        Form.btnAddQual.PerformClick()
+        Dim added As Task = Tasks(3)
+        Assert.Equal(New Date(2013, 10, 1), added.StartDateTime)
+        Assert.Equal(New Date(2013, 12, 1), added.EndDateTime)
+        Assert.Equal("A100", added.GetCustomProperty("AimRef"))
+        Assert.Equal("A new aim", added.GetCustomProperty("Description"))
+        Assert.Equal(-1, added.GetCustomProperty("AimId"))
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheQualification()
+        FillQualification("A100", "A new aim", 3, 2)
+        Form.btnclear.PerformClick()
+        Assert.Equal("", Form.txtaim.Text)
+        Assert.Equal("", Form.lblaimtitle.Text)
+        Assert.Equal(0D, Form.unumDuration.Value)
+        Assert.Equal(1D, Form.unumMonthStart.Value)
+    End Sub
+
+    <Fact>
+    Public Sub NewStartsAnEmptyOffering()
+        PickOffering()
+        ClickRow(1)
+        Form.btnNew.PerformClick()
+        Assert.Empty(Tasks)
+        Assert.Equal("", Form.ucmbOffering.Text)
+        Assert.Equal("", Form.txtaim.Text)
+        Assert.Equal(1D, Form.unumMonthStart.Value)
+        PickOffering()
+        Assert.Equal(3, Tasks.Count)
+    End Sub
+
+    <Fact>
+    Public Sub InsertTaskAddsTheQualificationAsATask()
+        PickOffering()
+        FillQualification("A100", "A new aim", 3, 2)
+        Form.InsertTaskToolStripMenuItem.PerformClick()
+        Assert.Equal(4, Tasks.Count)
+        Assert.Same(Tasks(3), Form.ugvOffering.ActiveTask)
+        Assert.Equal(New Date(2013, 10, 1), Tasks(3).StartDateTime)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteTaskRemovesTheActiveTask()
+        PickOffering()
+        ClickRow(1)
+        Form.DeleteTaskToolStripMenuItem.PerformClick()
+        Assert.Equal({"12345689", "65756745"}, From task In Tasks Select task.Name)
+        Assert.Null(Form.ugvOffering.ActiveTask)
+    End Sub
+
+    <Fact>
+    Public Sub EditTaskWritesTheQualificationIntoTheActiveTask()
+        PickOffering()
+        ClickRow(1)
+        FillQualification("A200", "Edited aim", 4, 3)
+        Form.EditTaskToolStripMenuItem.PerformClick()
+        Assert.Equal(New Date(2013, 11, 1), Tasks(1).StartDateTime)
+        Assert.Equal(New Date(2014, 2, 1), Tasks(1).EndDateTime)
+        Assert.Equal("A200", Tasks(1).GetCustomProperty("AimRef"))
+        Assert.Equal("Edited aim", Tasks(1).GetCustomProperty("Description"))
+        Assert.Equal(2, Tasks(1).GetCustomProperty("AimId"))
+    End Sub
 End Class
