@@ -55,7 +55,7 @@ Namespace Infragistics.Win.UltraWinSchedule
         End Sub
 
         Public Overloads Sub Add(start As DateTime, duration As TimeSpan, name As String, projectKey As String)
-            Add(New Task With {.Owner = Owner, .StartDateTime = start, .Duration = duration, .Name = name, .ProjectKey = projectKey})
+            Add(New Task With {.StartDateTime = start, .Duration = duration, .Name = name, .ProjectKey = projectKey, .Owner = Owner})
         End Sub
 
         ''' <summary>Adds a task of no project.</summary>
