@@ -97,7 +97,12 @@ Public Class OfferingTests
         Assert.Equal("46456434", Form.txtaim.Text)
         Assert.Equal("Aim 2", Form.lblaimtitle.Text)
         Assert.Equal(2D, Form.unumMonthStart.Value)
-        Assert.InRange(Form.unumDuration.Value, 3D, 5D)
+        Assert.Equal(4D, Form.unumDuration.Value)
+        ' The duration is counted from the task's own start, whatever today's date is.
+        ClickRow(0)
+        Assert.Equal(7D, Form.unumDuration.Value)
+        ClickRow(2)
+        Assert.Equal(2D, Form.unumDuration.Value)
     End Sub
 
     <Fact>
