@@ -141,7 +141,7 @@ Public Class frmOffering
                 ' This is the inverse of the -1 used when loading.
                 unumMonthStart.Value = (DateDiff(DateInterval.Month, CourseStartDate, ugvOffering.ActiveTask.StartDateTime) + 1)  'The first month should be as a month rather than 0
                 'Calculate the offering period
-                ActTime = ugvOffering.ActiveTask.StartDateTime.Add(ugvOffering.ActiveTask.Duration)
+                ActTime = ugvOffering.ActiveTask.EndDateTime
                 unumDuration.Value = DateDiff(DateInterval.Month, ugvOffering.ActiveTask.StartDateTime, ActTime)
             End If
         Catch ex As Exception
