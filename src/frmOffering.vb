@@ -92,13 +92,11 @@ Public Class frmOffering
 
     Private Sub LoadOfferingData(ByVal OfferingId As Integer)
 
-        Dim OfferingData As New DataTable
+        Dim OfferingData As DataTable
         Dim Duration As Integer
         Dim EndDateTime As DateTime
         Dim StartDateTime As DateTime
         Dim lngCurrentRecord As Integer = 0
-
-        Dim tmpTask As New Infragistics.Win.UltraWinSchedule.Task
 
         OfferingData = getOfferingData()
 
@@ -132,8 +130,6 @@ Public Class frmOffering
 
     End Sub
     Private Sub UpdateTaskInfo()
-        Dim ActTime As DateTime
-
         Try
             If Not IsNothing(ugvOffering.ActiveTask) Then
                 txtaim.Text = ugvOffering.ActiveTask.GetCustomProperty("AimRef")
@@ -141,8 +137,7 @@ Public Class frmOffering
                 ' This is the inverse of the -1 used when loading.
                 unumMonthStart.Value = (DateDiff(DateInterval.Month, CourseStartDate, ugvOffering.ActiveTask.StartDateTime) + 1)  'The first month should be as a month rather than 0
                 'Calculate the offering period
-                ActTime = ugvOffering.ActiveTask.EndDateTime
-                unumDuration.Value = DateDiff(DateInterval.Month, ugvOffering.ActiveTask.StartDateTime, ActTime)
+                unumDuration.Value = DateDiff(DateInterval.Month, ugvOffering.ActiveTask.StartDateTime, ugvOffering.ActiveTask.EndDateTime)
             End If
         Catch ex As Exception
 
