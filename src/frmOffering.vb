@@ -40,7 +40,7 @@ Public Class frmOffering
         unumMonthStart.Value = 1
     End Sub
 
-    Private Sub btnSaveQual_Click(sender As System.Object, e As System.EventArgs) Handles btnAddQual.Click, InsertTaskToolStripMenuItem.Click
+    Private Sub btnAddQual_Click(sender As System.Object, e As System.EventArgs) Handles btnAddQual.Click, InsertTaskToolStripMenuItem.Click
         Dim StartDateCalc As DateTime = CourseStartDate.AddMonths(CType(unumMonthStart.Value, Integer) - 1)
         Dim EndDateCalc As DateTime = StartDateCalc.AddMonths(CType(unumDuration.Value, Integer))
 
